@@ -1,0 +1,23 @@
+Imports System.Xml.XPath
+Imports System.IO.Path
+Imports System.Net.Sockets
+Imports System.Text.Encoding.ASCII
+Imports System.Management
+
+Public Class frmImportEntries
+
+    Public Meet As Meet
+
+    Private Sub frmImportEntries_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+    End Sub
+
+    Private Sub btnImportDelimited_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnImportDelimited.Click
+
+        ' Meet must be assigned beforehand; the delimited import dialog receives it and runs
+        ' modally.
+        Dim f As New frmImportDelimited(Me.Meet)
+        f.ShowDialog()
+
+    End Sub
+End Class
