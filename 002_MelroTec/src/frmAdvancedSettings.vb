@@ -15,7 +15,7 @@ Public Class frmAdvancedSettings
         Daddy.Settings.MeetsFolder = txtMeets.Text
         Daddy.Settings.TemplatesFolder = txtTemplates.Text
         Daddy.Settings.ExportsFolder = txtExports.Text
-        Daddy.LoadStartupChoices()
+        Daddy.LoadStartScreen()
     End Sub
 
     Private Sub btnMeetsBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMeetsBrowse.Click
@@ -43,6 +43,6 @@ Public Class frmAdvancedSettings
     End Sub
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
-        Daddy.LoadStartupChoices()
+        Daddy.LoadStartScreen()
     End Sub
 End Class
