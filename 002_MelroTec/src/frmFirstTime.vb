@@ -60,6 +60,7 @@ Public Class frmFirstTime
                 ' and logging in in order to prove that it works correctyl.
                 If (My.Computer.Network.IsAvailable) Then
                     Dim c As TelnoTorRestClient = New TelnoTorRestClient
+                    c.Url = Daddy.Settings.GetSetting("TelnoTor Url", c.Url)
                     ' Holds two elements, indexes 0 and 1.
                     Dim p(1) As TelnoTorRestClient.Param
                     p(0) = New TelnoTorRestClient.Param("user_name", txtTelnoTorUser.Text)
