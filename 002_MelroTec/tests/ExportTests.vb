@@ -171,15 +171,10 @@ Public Class ExportTests
         f.Daddy = Main
         f.Show()
         f.txtToEmail.Text = "coach@example.org"
-        ' Closes the "Email sent!" box.
-        Dim t As New Timer With {.Interval = 200, .Enabled = True}
-        AddHandler t.Tick, Sub()
-                               For Each Box As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form))
-                                   If Box.GetType.Name = "MessageBoxForm" Then Box.Close()
-                               Next
-                           End Sub
-        f.tileFinish.GetType().GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.tileFinish, {EventArgs.Empty})
-        t.Stop()
+        Dim Seen As List(Of String) = Answer(Reply("OK"))
+        ClickOn(f.tileFinish)
+        StopAnswering()
+        Assert.Equal({"Email sent!"}, Seen)
         Server.Kill()
         Dim Output As String = Server.StandardOutput.ReadToEnd()
         Assert.Contains("Subject: RaceTab App Key for Spring Relays", Output)

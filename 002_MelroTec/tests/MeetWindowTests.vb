@@ -5,48 +5,11 @@ Imports System.Reflection
 ''' (and the dialogs before it) from a timer as a user would, then reads the meet file and the grid.
 ''' </summary>
 Public Class MeetWindowTests
-    Private Shared Sub ClickOn(ByVal c As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, New Object() {EventArgs.Empty})
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        StopAnswering()
     End Sub
-
-    Private Shared Ticker As Timer
-
-    ''' <summary>
-    ''' Runs each action, in order, on the next modal form that opens, so the code after its
-    ''' ShowDialog can run.
-    ''' </summary>
-    Private Shared Sub Answer(ByVal ParamArray Actions() As Action(Of Form))
-        If Ticker IsNot Nothing Then Ticker.Dispose()
-        Dim Queue As New Queue(Of Action(Of Form))(Actions)
-        Dim Seen As New List(Of Form)
-        Ticker = New Timer With {.Interval = 50}
-        AddHandler Ticker.Tick, Sub()
-                                    For Each f As Form In Application.OpenForms
-                                        If f.Modal AndAlso f.Visible AndAlso Not Seen.Contains(f) Then
-                                            Seen.Add(f)
-                                            ' A dialog past the expected ones, or a failing action, closes the
-                                            ' dialog, so that the test fails instead of waiting.
-                                            Dim Act As Action(Of Form) = If(Queue.Count > 0, Queue.Dequeue(), Sub(x) x.Close())
-                                            f.BeginInvoke(Sub()
-                                                              Try
-                                                                  Act(f)
-                                                              Catch
-                                                                  f.Close()
-                                                              End Try
-                                                          End Sub)
-                                            Exit Sub
-                                        End If
-                                    Next
-                                End Sub
-        Ticker.Start()
-    End Sub
-
-    ''' <summary>
-    ''' An action on a form of type T.
-    ''' </summary>
-    Private Shared Function Act(Of T As Form)(ByVal A As Action(Of T)) As Action(Of Form)
-        Return Sub(f) A(CType(f, T))
-    End Function
 
     ''' <summary>
     ''' Chooses row Index of frmSelect, or cancels it when Index is -1.

@@ -20,27 +20,11 @@ Public Class StartupTests
             Window.Close()
         Next
         S.Dispose()
+        StopAnswering()
     End Sub
 
-    ''' <summary>
-    ''' Answers the modal dialogs that come next, in order: an InputBox gets the answer typed and OK
-    ''' pressed, a MessageBox gets the button named by the answer. Returns the dialogs' texts.
-    ''' </summary>
     Private Function Answer(ByVal ParamArray Answers() As String) As List(Of String)
-        Dim Seen As New List(Of String)
-        Dim Ticker As New Timer With {.Interval = 100}
-        AddHandler Ticker.Tick, Sub()
-                                    Dim Dialog As Form = Application.OpenForms.OfType(Of Form).FirstOrDefault(Function(f) f.Modal)
-                                    If Dialog Is Nothing Then Exit Sub
-                                    Dim MessageText As FieldInfo = Dialog.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                                    Seen.Add(If(MessageText Is Nothing, Dialog.Controls.OfType(Of Label).First.Text, MessageText.GetValue(Dialog)))
-                                    Dim Box As TextBox = Dialog.Controls.OfType(Of TextBox).FirstOrDefault
-                                    If Box IsNot Nothing Then Box.Text = Answers(Seen.Count - 1)
-                                    Dialog.Controls.OfType(Of Button).First(Function(b) b.Text = If(Box Is Nothing, Answers(Seen.Count - 1), "OK")).PerformClick()
-                                    If Seen.Count = Answers.Length Then Ticker.Stop()
-                                End Sub
-        Ticker.Start()
-        Return Seen
+        Return Dialogs.Answer(Answers.Select(AddressOf Reply).ToArray)
     End Function
 
     Private Function MeetWindow() As frmMain

@@ -1,10 +1,4 @@
-Imports System.Reflection
-
 Public Class TileTests
-    Private Shared Sub ClickOn(ByVal c As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, New Object() {EventArgs.Empty})
-    End Sub
-
     <Fact>
     Public Sub AClickOnATilesCaptionReachesTheFormsHandler()
         Dim f As New frmClearHeat
