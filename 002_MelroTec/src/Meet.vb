@@ -260,11 +260,11 @@ Public Class Meet
     End Function
 
     ''' <summary>
-    ''' The entries of a heat in place order, those without a place last: id, place, bib, name,
-    ''' team, finish_time (ms).
+    ''' The entries of a heat in place order, those without a place last: id, athlete_id, place, bib,
+    ''' name, team, finish_time (ms).
     ''' </summary>
     Public Function Entries_GetHeat(ByVal EventId As Integer, ByVal Round As Integer, ByVal Heat As Integer) As DataTable
-        Return Database.GetTable("SELECT e.id, e.place, a.bib_no AS bib, TRIM(IFNULL(a.fname, '') || ' ' || IFNULL(a.lname, '')) AS name, t.name AS team, e.finish_time " &
+        Return Database.GetTable("SELECT e.id, IFNULL(e.athlete_id, 0) AS athlete_id, e.place, a.bib_no AS bib, TRIM(IFNULL(a.fname, '') || ' ' || IFNULL(a.lname, '')) AS name, t.name AS team, e.finish_time " &
             "FROM entries e LEFT JOIN athletes a ON a.id = e.athlete_id LEFT JOIN teams t ON t.id = a.team_id " &
             "WHERE e.event_id = @p0 AND e.round = @p1 AND e.heat = @p2 ORDER BY IFNULL(e.place, 0) = 0, e.place, e.id", EventId, Round, Heat)
     End Function

@@ -80,10 +80,10 @@ Public Class Startup
         If File.Exists(strPath) AndAlso MessageBox.Show("Meet by that name already exists.  Do you want to overwrite it?", "Overwrite?", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question) <> Windows.Forms.DialogResult.Yes Then Exit Sub
         Dim NewMeet As New Meet(strPath)
         NewMeet.MeetName = strName
-        ' The settings "Venue", "City", "State" and "Country" are kept in meta as venue, city...
-        For Each Name As String In New String() {"Venue", "City", "State", "Country"}
-            NewMeet.Meta_Set(Name.ToLower, Settings.GetSetting(Name, ""))
-        Next
+        NewMeet.Venue = Settings.GetSetting("Venue", "")
+        NewMeet.City = Settings.GetSetting("City", "")
+        NewMeet.State = Settings.GetSetting("State", "")
+        NewMeet.Country = Settings.GetSetting("Country", "")
         NewMeet.StartDate = Today
         NewMeet.EndDate = Today
         NewMeet.Sport = Sport

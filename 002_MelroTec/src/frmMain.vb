@@ -87,7 +87,7 @@ Public Class frmMain
             Dim E As New Entry(CurrentEvent.Id, numRound.Value, numHeat.Value)
             If Place <= Heat.Rows.Count Then
                 E.Id = Heat.Rows(Place - 1)("id")
-                E.AthleteID = CInt(Meet.Database.GetValue("SELECT athlete_id FROM entries WHERE id = @p0", E.Id))
+                E.AthleteID = Heat.Rows(Place - 1)("athlete_id")
             End If
             E.Place = Place
             E.FinishTime = Time
