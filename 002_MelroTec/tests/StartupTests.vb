@@ -16,7 +16,6 @@ Public Class StartupTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each Window As frmMain In Application.OpenForms.OfType(Of frmMain).ToList
-            Window.Meet.Close()
             Window.Close()
         Next
         S.Dispose()
@@ -115,7 +114,6 @@ Public Class StartupTests
         Assert.Equal("A/B Relays", Meet.MeetName)
         Assert.Equal(S.Settings.GetSetting("City", ""), Meet.City)
         Assert.False(S.Visible)
-        Meet.Close()
         MeetWindow().Close()
         Assert.True(S.Visible)
         Assert.Null(S.Page)
@@ -128,7 +126,6 @@ Public Class StartupTests
         S.Show()
         S.btnNewMeet.PerformClick()
         CType(S.Page, frmNewMeet).btnRoad.PerformClick()
-        MeetWindow().Meet.Close()
         MeetWindow().Close()
         S.NewMeetFromScratch("CC")
         Assert.Equal("Meet by that name already exists.  Do you want to overwrite it?", Seen(2))
@@ -159,7 +156,6 @@ Public Class StartupTests
         S.Show()
         S.OpenRtabFile(Old)
         Assert.Equal("Old Meet", MeetWindow().Meet.MeetName)
-        MeetWindow().Meet.Close()
         MeetWindow().Close()
         Assert.Equal(Old, S.lstRecent.Items(0))
         S.lstRecent.SelectedIndex = 0
