@@ -77,7 +77,10 @@ Public Class Startup
         Dim strName As String = InputBox("What do you want to call the meet?", "Meet Name")
         If strName.Length = 0 Then Exit Sub
         Dim strPath As String = Settings.MeetsFolder & Today.Year & " " & strName.Replace("\", "-").Replace("/", "-") & ".rtab"
-        If File.Exists(strPath) AndAlso MessageBox.Show("Meet by that name already exists.  Do you want to overwrite it?", "Overwrite?", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question) <> Windows.Forms.DialogResult.Yes Then Exit Sub
+        If File.Exists(strPath) Then
+            If MessageBox.Show("Meet by that name already exists.  Do you want to overwrite it?", "Overwrite?", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question) <> Windows.Forms.DialogResult.Yes Then Exit Sub
+            File.Delete(strPath)
+        End If
         Dim NewMeet As New Meet(strPath)
         NewMeet.MeetName = strName
         NewMeet.Venue = Settings.GetSetting("Venue", "")
@@ -113,6 +116,10 @@ Public Class Startup
     ''' password. The meet becomes the newest recent meet.
     ''' </summary>
     Public Sub OpenRtabFile(ByVal Path As String)
+        If Not File.Exists(Path) Then
+            MessageBox.Show("The meet file " & Path & " can't be found.  It may have been moved or deleted.")
+            Exit Sub
+        End If
         If Not IsSqlDatabase(Path) Then
             MessageBox.Show(If(IsRaceTab2File(Path), "That is a RaceTab 2 Meet file and can't be opened in RaceTab 3.", "Unknown file type."))
             Exit Sub

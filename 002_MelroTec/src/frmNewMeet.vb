@@ -141,11 +141,12 @@ Public Class frmNewMeet
             ' hyphens. For example, "A/B Relays" becomes "<year> A-B Relays".
             strPath &= Today.Year & " " & strName.Replace("\", "-").Replace("/", "-")
             If My.Computer.FileSystem.FileExists(strPath & ".rtab") Then
-                ' Both No and Cancel abort, so only Yes goes on to create the meet over the
-                ' existing file.
+                ' Both No and Cancel abort, so only Yes goes on: the existing file is deleted and
+                ' a new meet is made in its place.
                 If MessageBox.Show("Overwrite?", "Meet by that name already exists.  Do you want to overwrite it?", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1) <> Windows.Forms.DialogResult.Yes Then
                     Exit Sub
                 End If
+                My.Computer.FileSystem.DeleteFile(strPath & ".rtab")
             End If
             Dim NewMeet As New Meet(strPath & ".rtab")
             NewMeet.MeetName = strName

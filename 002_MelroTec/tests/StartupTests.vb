@@ -126,12 +126,18 @@ Public Class StartupTests
         S.Show()
         S.btnNewMeet.PerformClick()
         CType(S.Page, frmNewMeet).btnRoad.PerformClick()
+        MeetWindow().Meet.Event_Add("Old 5K")
         MeetWindow().Close()
         S.NewMeetFromScratch("CC")
         Assert.Equal("Meet by that name already exists.  Do you want to overwrite it?", Seen(2))
         Assert.Empty(Application.OpenForms.OfType(Of frmMain))
         Dim Made As New Meet(S.Settings.MeetsFolder & Today.Year & " Cross Town.rtab")
-        Assert.Equal({"Cross Town", "Road"}, {Made.MeetName, Made.Sport})
+        Assert.Equal({"Cross Town", "Road", "1"}, {Made.MeetName, Made.Sport, Made.Database.GetValue("SELECT count(*) FROM events").ToString})
+        Made.Close()
+        Answer("Cross Town", "Yes")
+        S.NewMeetFromScratch("CC")
+        Made = MeetWindow().Meet
+        Assert.Equal({"Cross Town", "CC", "0"}, {Made.MeetName, Made.Sport, Made.Database.GetValue("SELECT count(*) FROM events").ToString})
     End Sub
 
     <Fact>
@@ -158,9 +164,19 @@ Public Class StartupTests
         Assert.Equal("Old Meet", MeetWindow().Meet.MeetName)
         MeetWindow().Close()
         Assert.Equal(Old, S.lstRecent.Items(0))
-        S.lstRecent.SelectedIndex = 0
-        GetType(Control).GetMethod("OnMouseUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(S.lstRecent, {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
+        Dim ClickFirstRecent = Sub()
+                                   S.lstRecent.SelectedIndex = 0
+                                   GetType(Control).GetMethod("OnMouseUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(S.lstRecent, {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
+                               End Sub
+        ClickFirstRecent()
         Assert.Equal(Old, MeetWindow().Meet.FileName)
+        MeetWindow().Close()
+        File.Delete(Old)
+        Dim Seen As List(Of String) = Answer("OK")
+        ClickFirstRecent()
+        Assert.Equal({"The meet file " & Old & " can't be found.  It may have been moved or deleted."}, Seen)
+        Assert.Empty(Application.OpenForms.OfType(Of frmMain))
+        Assert.True(S.Visible)
     End Sub
 
     <Fact>
