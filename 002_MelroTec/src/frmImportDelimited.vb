@@ -28,6 +28,10 @@ Public Class frmImportDelimited
         If rdoTab.Checked Then Delimiter = vbTab
         If rdoSemicolon.Checked Then Delimiter = ";"c
         If rdoPipe.Checked Then Delimiter = "|"c
+        If txtFile.Text.Trim.Length = 0 Then
+            MessageBox.Show("Choose the file to import.")
+            Exit Sub
+        End If
         Dim Lines() As String = File.ReadAllLines(txtFile.Text)
         Dim Names() As String = Lines(0).Split(Delimiter)
         For i As Integer = 1 To Lines.Length - 1

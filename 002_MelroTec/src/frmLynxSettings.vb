@@ -46,6 +46,8 @@ Public Class frmLynxSettings
         chkExportAthletes.Checked = Lynx.ExportPpl
         chkExportSchedule.Checked = Lynx.ExportSch
 
+        rdoFieldOn.Checked = Lynx.ShowField
+
         Select Case [Type]
             Case MelroTec.Lynx.FAT_Type.Lynx
                 SetLynx()

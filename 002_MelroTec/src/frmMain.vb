@@ -270,7 +270,7 @@ Public Class frmMain
     End Sub
 
     Private Sub mnuAbout_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuAbout.Click
-        Dim f As New frmAboutRaceTabApps("Meet manager, version " & Application.ProductVersion & "." & vbCrLf & "Events, entries, results, imports and exports of track, road and cross country meets.")
+        Dim f As New frmAboutRaceTabApps("Meet manager, version " & My.Application.Info.Version.ToString & "." & vbCrLf & "Events, entries, results, imports and exports of track, road and cross country meets.")
         f.ShowDialog(Me)
     End Sub
 #End Region

@@ -272,15 +272,20 @@ Public Class MeetWindowTests
         Dim Source As String = NewMeetPath() & ".txt"
         File.WriteAllText(Source, "bib_no;fname;lname;team_name;age;chip;event" & vbCrLf & "5;Ann;Lee;Harriers;34;C5;5K" & vbCrLf & "6;Bob;Ray;;41;;5K" & vbCrLf)
         Dim w As frmMain = OpenWindow(m)
-        Answer(Act(Of frmImportEntries)(Sub(f)
+        Dim StayedOpen As Boolean = False
+        Dim Seen As List(Of String) = Answer(Act(Of frmImportEntries)(Sub(f)
                    f.btnImportDelimited.PerformClick()
                    f.Close()
                End Sub), Act(Of frmImportDelimited)(Sub(f)
+                            f.btnImport.PerformClick()
+                            StayedOpen = f.Visible
                             f.txtFile.Text = Source
                             f.rdoSemicolon.Checked = True
                             f.btnImport.PerformClick()
-                        End Sub))
+                        End Sub), Reply("OK"))
         w.mnuImportEntries.PerformClick()
+        Assert.Equal("Choose the file to import.", Seen(2))
+        Assert.True(StayedOpen)
         Assert.Equal("5K", w.lstEvents.Text)
         Assert.Equal(2, w.grdEntries.Rows.Count)
         Assert.Equal("Ann Lee Harriers 34", Value(m, "SELECT fname || ' ' || lname || ' ' || t.name || ' ' || age FROM athletes a JOIN teams t ON t.id = a.team_id"))
@@ -332,11 +337,20 @@ Public Class MeetWindowTests
 
     <Fact>
     Public Sub LynxSettingsOpenWithTheMeetsLynx()
-        Dim w As frmMain = OpenWindow(NewMeet())
+        Dim m As Meet = NewMeet()
+        Dim w As frmMain = OpenWindow(m)
         Dim Checked As Boolean = False
         Answer(Act(Of frmLynxSettings)(Sub(f)
                    Checked = f.rdoLynx.Checked
+                   f.rdoFieldOn.Checked = True
                    f.btnOK.PerformClick()
+               End Sub))
+        w.mnuLynx.PerformClick()
+        Assert.True(Checked)
+        Assert.Equal("True", m.Meta_Get("lynx_show_field"))
+        Answer(Act(Of frmLynxSettings)(Sub(f)
+                   Checked = f.rdoFieldOn.Checked
+                   f.btnCancel.PerformClick()
                End Sub))
         w.mnuLynx.PerformClick()
         Assert.True(Checked)
