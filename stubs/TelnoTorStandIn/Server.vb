@@ -78,6 +78,7 @@ Public Class Server
         End If
         Dim Bytes() As Byte = Encoding.UTF8.GetBytes(Reply)
         Context.Response.ContentType = "text/xml; charset=utf-8"
+        Context.Response.ContentLength64 = Bytes.Length
         Context.Response.OutputStream.Write(Bytes, 0, Bytes.Length)
         Context.Response.Close()
     End Sub
