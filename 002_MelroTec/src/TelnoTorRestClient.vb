@@ -153,7 +153,7 @@ Public Class TelnoTorRestClient
 
     ''' <summary>
     ''' Method here is the API method name, separate from the HTTP verb in Me.Method. Exceptions are
-    ''' swallowed, so after a failed call LastResponse still holds the previous reply.
+    ''' swallowed, and a failed call leaves LastResponse empty, so IsOK is False.
     ''' </summary>
     Public Sub CallMethod(ByVal Method As String, Optional ByVal Args() As Param = Nothing)
         Dim QueryString As String = BuildQueryString(Method, Args)
@@ -198,7 +198,8 @@ Public Class TelnoTorRestClient
 
             ' Get the response
             System.Net.ServicePointManager.Expect100Continue = False
-            ' HTTP error statuses throw WebException here, which the Catch below absorbs.
+            ' HTTP error statuses throw WebException here, which the Catch below absorbs after
+            ' emptying LastResponse.
             Response = WebRequest.GetResponse
             Reader = New StreamReader(Response.GetResponseStream)
 
@@ -209,6 +210,9 @@ Public Class TelnoTorRestClient
             Response.Close()
         Catch Ex As Exception
             Dim msg As String = Ex.ToString
+            Me.LastResponse = ""
+        Finally
+            If Response IsNot Nothing Then Response.Close()
         End Try
     End Sub
 
@@ -275,7 +279,7 @@ Public Class TelnoTorRestClient
 
                 'convert to C# style string of unsigned formed char
                 PostHeaderBytes = System.Text.Encoding.ASCII.GetBytes(PostHeader)
-                EndingBoundaryBytes = System.Text.Encoding.ASCII.GetBytes(vbCrLf & "--" & Boundary & vbCrLf)
+                EndingBoundaryBytes = System.Text.Encoding.ASCII.GetBytes(vbCrLf & "--" & Boundary & "--" & vbCrLf)
 
                 ' string to read the file in chucks so we don't
                 ' suck up all the memory on the local machine for
@@ -302,7 +306,7 @@ Public Class TelnoTorRestClient
                     ReDim Buffer(CInt(Math.Min(4096 - 1, FileStream.Length)))
 
                     BytesRead = FileStream.Read(Buffer, 0, Buffer.Length)
-                    Dim FileRead As Integer = 0
+                    Dim FileRead As Integer = BytesRead
                     Try
                         While (BytesRead > 0)
                             RequestStream.Write(Buffer, 0, BytesRead)

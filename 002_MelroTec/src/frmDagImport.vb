@@ -37,11 +37,11 @@ Public Class frmDagImport
         'try
         Try
             Dim dag As New Dag
-            If cboTime.Text = "PM" Then
+            If cboTime.Text <> "Military" Then
                 Dim split() As String = mtxtHour.Text.Split(":"c)
-                ' PM hours are moved onto a 24-hour clock. For example, 03:15:00 becomes 15:15:00,
-                ' and 12:30:00 stays 12:30:00.
-                dag.ClockStart = CStr(CDbl(split(0)) Mod 12 + 12) & ":" & split(1) & ":" & split(2)
+                ' AM and PM hours are moved onto a 24-hour clock. For example, 03:15:00 PM becomes
+                ' 15:15:00, 12:30:00 PM stays 12:30:00, and 12:30:00 AM becomes 0:30:00.
+                dag.ClockStart = CStr(CDbl(split(0)) Mod 12 + IIf(cboTime.Text = "PM", 12, 0)) & ":" & split(1) & ":" & split(2)
             Else
                 dag.ClockStart = mtxtHour.Text
             End If

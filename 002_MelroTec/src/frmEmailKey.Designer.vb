@@ -38,6 +38,8 @@ Partial Class frmEmailKey
         '
         'Panel5
         '
+        Me.Panel5.BackgroundImage = My.Resources.Resources.red_to_black_gradient_bg1
+        Me.Panel5.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.Panel5.Controls.Add(Me.tileFinish)
         Me.Panel5.Controls.Add(Me.tileBack)
         Me.Panel5.Controls.Add(Me.Label3)

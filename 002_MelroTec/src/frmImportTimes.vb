@@ -63,11 +63,12 @@ Public Class frmImportTimes
 
         Dim S() As String = Contents.Split(Delimiter)
 
-        ' Appending starts at the current last slot and overwrites it. After Clear that slot is
-        ' the single empty entry.
+        ' Appending starts at the current last slot and overwrites it when it is empty, else
+        ' after it. After Clear that slot is the single empty entry.
         Dim O As Integer = 0
         If Not IsNothing(Lines) Then
             O = Lines.Length - 1
+            If Lines(O) <> "" Then O += 1
             ReDim Preserve Lines(((Lines.Length + S.Length) - 1))
         Else
             ReDim Lines((S.Length - 1))
@@ -145,12 +146,14 @@ Public Class frmImportTimes
             AddFile(D.FileName)
             ParseContents()
         End If
+        D.Dispose()
     End Sub
     Private Sub lnkEditSource_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkEditSource.LinkClicked
         Dim F As New frmCsvEdit
         F.txtSource.Text = Source
         AddHandler F.SourceEdited, AddressOf EditSource
         F.ShowDialog()
+        F.Dispose()
     End Sub
     Private Sub EditSource(ByVal Text As String)
         ' The edited text replaces every line rather than adding to them.

@@ -220,6 +220,7 @@ Partial Class frmSerialPortSetup
         'rdoSBNone
         '
         Me.rdoSBNone.AutoSize = True
+        Me.rdoSBNone.Enabled = False
         Me.rdoSBNone.Location = New System.Drawing.Point(135, 19)
         Me.rdoSBNone.Name = "rdoSBNone"
         Me.rdoSBNone.Size = New System.Drawing.Size(51, 17)

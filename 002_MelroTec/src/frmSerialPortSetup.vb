@@ -75,7 +75,7 @@ Public Class frmSerialPortSetup
     End Sub
 
     Private Sub Save()
-        SerialPort1.PortName = cbxPorts.GetItemText(cbxPorts.SelectedItem)
+        If cbxPorts.SelectedItem IsNot Nothing Then SerialPort1.PortName = cbxPorts.GetItemText(cbxPorts.SelectedItem)
         If rdoBaud1200.Checked Then
             SerialPort1.BaudRate = 1200
         ElseIf rdoBaud14400.Checked Then

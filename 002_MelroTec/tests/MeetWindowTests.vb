@@ -256,13 +256,23 @@ Public Class MeetWindowTests
         Dim w As frmMain = OpenWindow(m)
         w.Settings.EditSetting("Email Key To", "coach@example.org")
         Dim Shown As String = ""
+        Dim Behind As Color = Color.White
         Answer(Act(Of frmEmailKey)(Sub(f)
                    Shown = f.txtToEmail.Text & " " & f.txtBody.Text
+                   ' The white title must stand on something other than white on the screen.
+                   For i As Integer = 1 To 10
+                       Application.DoEvents()
+                       Threading.Thread.Sleep(30)
+                   Next
+                   Dim Shot As New Bitmap(f.lblTitle.Width, f.lblTitle.Height)
+                   Graphics.FromImage(Shot).CopyFromScreen(f.lblTitle.PointToScreen(Point.Empty), Point.Empty, Shot.Size)
+                   Behind = Shot.GetPixel(1, 1)
                    ClickOn(f.tileBack)
                End Sub))
         w.mnuEmailKey.PerformClick()
         Assert.StartsWith("coach@example.org", Shown)
         Assert.EndsWith(m.TelnoTorApiHash, Shown)
+        Assert.NotEqual(Color.White.ToArgb, Behind.ToArgb)
         w.Close()
     End Sub
 
@@ -315,6 +325,13 @@ Public Class MeetWindowTests
         Assert.Equal("1:1:242500,2:2:243250,0:3:3600000", Value(m, "SELECT group_concat(athlete_id || ':' || place || ':' || finish_time) FROM (SELECT * FROM entries ORDER BY place)"))
         Assert.Equal(3, w.grdEntries.Rows.Count)
         w.Close()
+        ' Preloaded files are shown at once, each line kept though a file ends without a break.
+        Dim Preloaded As New frmImportTimes With {.PreloadFiles = {NewMeetPath(), NewMeetPath()}}
+        File.WriteAllText(Preloaded.PreloadFiles(0), "4:02.5")
+        File.WriteAllText(Preloaded.PreloadFiles(1), "243.25")
+        Preloaded.Show()
+        Assert.Equal("4:02.5" & vbNewLine & "243.25" & vbNewLine, Preloaded.txtTimes.Text)
+        Preloaded.Close()
     End Sub
 
     <Fact>
@@ -367,16 +384,24 @@ Public Class MeetWindowTests
                    f.rdoBaud38400.Checked = True
                    f.rdoParityOdd.Checked = True
                    f.rdoSB2.Checked = True
+                   ' As a user's click, which a button that can't be chosen ignores.
+                   If f.rdoSBNone.CanSelect Then f.rdoSBNone.PerformClick()
                    f.rdoHSXX.Checked = True
                    f.btnOK.PerformClick()
                End Sub))
         w.mnuSerialPort.PerformClick()
+        ' The kept port is not among the listed ones, so none is chosen, and OK keeps it.
         Answer(Act(Of frmSerialPortSetup)(Sub(f)
-                   Again = String.Join(" ", f.SerialPort1.PortName, f.SerialPort1.BaudRate, f.SerialPort1.Parity, f.SerialPort1.StopBits, f.SerialPort1.Handshake, f.rdoBaud38400.Checked)
+                   f.rdoBaud1200.Checked = True
+                   f.btnOK.PerformClick()
+               End Sub))
+        w.mnuSerialPort.PerformClick()
+        Answer(Act(Of frmSerialPortSetup)(Sub(f)
+                   Again = String.Join(" ", f.SerialPort1.PortName, f.SerialPort1.BaudRate, f.SerialPort1.Parity, f.SerialPort1.StopBits, f.SerialPort1.Handshake, f.rdoBaud1200.Checked)
                    f.btnCancel.PerformClick()
                End Sub))
         w.mnuSerialPort.PerformClick()
-        Assert.Equal("/dev/ttyUSB7 38400 Odd Two XOnXOff True", Again)
+        Assert.Equal("/dev/ttyUSB7 1200 Odd Two XOnXOff True", Again)
         w.Close()
     End Sub
 

@@ -32,6 +32,11 @@ Public Class TelnoTorTests
         Assert.Equal(0, c.Status)
         Assert.Equal("Invalid user name or password.", c.Message)
         Assert.Equal(0, c.LastResponseTable.Columns.Count)
+        ' A failed call leaves no reply behind to be read as this one's.
+        c.Url = Server.Url.Replace("/rest", "/none")
+        c.CallMethod("auth.getSessionKey", Login("ann", "secret"))
+        Assert.False(c.IsOK)
+        Assert.Equal(-10, c.Status)
     End Sub
 
     <Fact>
