@@ -205,13 +205,11 @@ Public Class TelnoTorRestClient
 
             ' Read the response into the response string
             Me.LastResponse = Reader.ReadToEnd
-
-            ' Close the response stream and the web response
-            Response.Close()
         Catch Ex As Exception
             Dim msg As String = Ex.ToString
             Me.LastResponse = ""
         Finally
+            ' Close the response stream and the web response
             If Response IsNot Nothing Then Response.Close()
         End Try
     End Sub
