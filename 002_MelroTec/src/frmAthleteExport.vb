@@ -19,7 +19,7 @@ Public Class frmAthleteExport
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         Dim Delimiter As String
         Dim CurrentLine As String
-        Dim SatNo As String
+        Dim FileName As String
         Dim i As Integer
 
         ' Rebuilt on every export and filled only while row 0 is processed. If the view has no
@@ -43,9 +43,9 @@ Public Class frmAthleteExport
         SaveFileDialog1.Filter = "Text Documents (*.txt)|*.txt|CSV Files (*.csv)|*.csv|All Files (*.*)|*.*"
         SaveFileDialog1.InitialDirectory = Settings.ExportsFolder
         SaveFileDialog1.RestoreDirectory = True
-        SatNo = Meet.MeetName & " Athletes List.csv"
-        SatNo = SatNo.Replace("/", "-").Replace("\", " ") ' Cannot have file names with / or \ in them.
-        SaveFileDialog1.FileName = SatNo
+        FileName = Meet.MeetName & " Athletes List.csv"
+        FileName = FileName.Replace("/", "-").Replace("\", " ") ' Cannot have file names with / or \ in them.
+        SaveFileDialog1.FileName = FileName
 
         If SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Dim Progress As New frmProgressBar

@@ -51,7 +51,7 @@ Public Class frmDagImport
             'get the dag results
             Dim dt As DataTable = dag.GetResultsAsDataTable()
 
-            Dim intAthleteId As String = ""
+            Dim intAthleteId As Integer = 0
             Dim intPlace As Integer = 0
 
             For Each dr As DataRow In dt.Rows

@@ -12,7 +12,7 @@ Public Class frmGroup
     Public Group As Group
     Public Meet As Meet
 
-    Private Sub frmDivision_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmGroup_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         txtName.Text = Group.Name
         ' Loading min first may push max up before max is set; values outside 0..115 throw.

@@ -37,7 +37,7 @@ Partial Class frmSerialPortSetup
         Me.GroupBox1 = New System.Windows.Forms.GroupBox
         Me.rdoSBNone = New System.Windows.Forms.RadioButton
         Me.rdoSB2 = New System.Windows.Forms.RadioButton
-        Me.rdpSB15 = New System.Windows.Forms.RadioButton
+        Me.rdoSB15 = New System.Windows.Forms.RadioButton
         Me.rdoSB1 = New System.Windows.Forms.RadioButton
         Me.btnOK = New System.Windows.Forms.Button
         Me.btnCancel = New System.Windows.Forms.Button
@@ -208,7 +208,7 @@ Partial Class frmSerialPortSetup
         '
         Me.GroupBox1.Controls.Add(Me.rdoSBNone)
         Me.GroupBox1.Controls.Add(Me.rdoSB2)
-        Me.GroupBox1.Controls.Add(Me.rdpSB15)
+        Me.GroupBox1.Controls.Add(Me.rdoSB15)
         Me.GroupBox1.Controls.Add(Me.rdoSB1)
         Me.GroupBox1.Location = New System.Drawing.Point(267, 74)
         Me.GroupBox1.Name = "GroupBox1"
@@ -238,15 +238,15 @@ Partial Class frmSerialPortSetup
         Me.rdoSB2.Text = "2"
         Me.rdoSB2.UseVisualStyleBackColor = True
         '
-        'rdpSB15
+        'rdoSB15
         '
-        Me.rdpSB15.AutoSize = True
-        Me.rdpSB15.Location = New System.Drawing.Point(52, 19)
-        Me.rdpSB15.Name = "rdpSB15"
-        Me.rdpSB15.Size = New System.Drawing.Size(40, 17)
-        Me.rdpSB15.TabIndex = 21
-        Me.rdpSB15.Text = "1.5"
-        Me.rdpSB15.UseVisualStyleBackColor = True
+        Me.rdoSB15.AutoSize = True
+        Me.rdoSB15.Location = New System.Drawing.Point(52, 19)
+        Me.rdoSB15.Name = "rdoSB15"
+        Me.rdoSB15.Size = New System.Drawing.Size(40, 17)
+        Me.rdoSB15.TabIndex = 21
+        Me.rdoSB15.Text = "1.5"
+        Me.rdoSB15.UseVisualStyleBackColor = True
         '
         'rdoSB1
         '
@@ -445,7 +445,7 @@ Partial Class frmSerialPortSetup
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents rdoSBNone As System.Windows.Forms.RadioButton
     Friend WithEvents rdoSB2 As System.Windows.Forms.RadioButton
-    Friend WithEvents rdpSB15 As System.Windows.Forms.RadioButton
+    Friend WithEvents rdoSB15 As System.Windows.Forms.RadioButton
     Friend WithEvents rdoSB1 As System.Windows.Forms.RadioButton
     Friend WithEvents btnOK As System.Windows.Forms.Button
     Friend WithEvents btnCancel As System.Windows.Forms.Button

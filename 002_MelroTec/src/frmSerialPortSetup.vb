@@ -67,7 +67,7 @@ Public Class frmSerialPortSetup
             Case StopBits.One
                 rdoSB1.Checked = True
             Case StopBits.OnePointFive
-                rdpSB15.Checked = True
+                rdoSB15.Checked = True
             Case Else
                 rdoSB2.Checked = True
         End Select
