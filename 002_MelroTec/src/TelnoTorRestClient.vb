@@ -32,14 +32,13 @@ Public Class TelnoTorRestClient
 
     Public ReadOnly Property LastResponseTable() As DataTable
         Get
-            Dim Xml As String = Me.LastResponse
             Dim dt As DataTable = New DataTable
             Dim doc As New XmlDocument()
             Dim namespaceMgr As New XmlNamespaceManager(doc.NameTable)
             namespaceMgr.AddNamespace("ms", "http://api.telnotor.com/1.1/")
             ' This is not caught, so reading the table before any call has filled LastResponse, or
             ' after a reply that is not XML, throws XmlException.
-            doc.LoadXml(Xml)
+            doc.LoadXml(Me.LastResponse)
             Dim items As XmlNodeList = doc.SelectNodes("/ms:response/ms:content/ms:list/ms:item", namespaceMgr)
             ' A list reply wins; otherwise one item is read, and if neither exists the table comes
             ' back with no columns and no rows.
@@ -71,8 +70,7 @@ Public Class TelnoTorRestClient
                     ' is replaced. For example, LastName "Smith" and FirstName "Jane" give "Smith,
                     ' Jane".
                     If (dt.Columns.Contains("FirstName") And dt.Columns.Contains("LastName") And dt.Columns.Contains("DisplayName")) Then
-                        Dim Name As String = dr("LastName") & ", " & dr("FirstName")
-                        dr("DisplayName") = Name
+                        dr("DisplayName") = dr("LastName") & ", " & dr("FirstName")
                     End If
 
                     dt.Rows.Add(dr)
@@ -205,8 +203,7 @@ Public Class TelnoTorRestClient
 
             ' Read the response into the response string
             Me.LastResponse = Reader.ReadToEnd
-        Catch Ex As Exception
-            Dim msg As String = Ex.ToString
+        Catch
             Me.LastResponse = ""
         Finally
             ' Close the response stream and the web response
@@ -359,7 +356,6 @@ Public Class TelnoTorRestClient
     ''' example "session_key=", and only Args values are URL-encoded.
     ''' </summary>
     Private Function BuildQueryString(ByVal Method As String, Optional ByVal Args() As Param = Nothing) As String
-        Dim e As New HttpUtility
         Dim QueryString As String = ""
         QueryString &= "api_key=" & Me.ApiKey
         QueryString &= "&method=" & Method

@@ -27,7 +27,7 @@ Public Class frmAthleteExport
         RememberFields = New Hashtable
 
         ' Tab is used whenever none of the other options is selected.
-        Delimiter = Chr(9)
+        Delimiter = vbTab
         If rdoComma.Checked = True Then
             Delimiter = ","
         ElseIf rdoPipe.Checked = True Then

@@ -34,7 +34,6 @@ Public Class frmDagImport
     End Sub
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
-        'try
         Try
             Dim dag As New Dag
             If cboTime.Text <> "Military" Then

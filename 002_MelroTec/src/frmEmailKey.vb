@@ -1,9 +1,3 @@
-Imports System.Xml.XPath
-Imports System.IO.Path
-Imports System.Net.Sockets
-Imports System.Text.Encoding.ASCII
-Imports System.Management
-
 Public Class frmEmailKey
 
     Public Meet As Meet

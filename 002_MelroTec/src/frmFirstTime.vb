@@ -107,7 +107,7 @@ Public Class frmFirstTime
             ' The user name is saved even when unverified. The password is never written to
             ' settings here.
             Daddy.Settings.EditSetting("TelnoTor User Name", txtTelnoTorUser.Text)
-            Daddy.Settings.EditSetting("First Time", CStr(0))
+            Daddy.Settings.EditSetting("First Time", "0")
 
             RaiseEvent IsSuccessful()
         Else

@@ -21,7 +21,7 @@ Public Class frmImportTimes
                     If Line Is Nothing Then Line = ""
                     ' Null characters are stripped so the source editor shows clean text. Empty
                     ' slots become blank lines.
-                    S &= Line.Replace(Chr(0), "") & vbNewLine
+                    S &= Line.Replace(vbNullChar, "") & vbNewLine
                 Next
             End If
 
@@ -53,7 +53,7 @@ Public Class frmImportTimes
     Private Sub AddText(ByVal Contents As String)
         ' Empty input leaves Lines unchanged, and Nothing if nothing was added before.
         If Contents.Length = 0 Then Exit Sub
-        Dim Delimiter As Char = Chr(126)
+        Dim Delimiter As Char = "~"c
 
         ' CRLF must be replaced first so it becomes one break, not two. Any literal tilde in the
         ' text also splits a line.
