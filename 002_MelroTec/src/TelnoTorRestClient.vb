@@ -156,7 +156,7 @@ Public Class TelnoTorRestClient
     Public Sub CallMethod(ByVal Method As String, Optional ByVal Args() As Param = Nothing)
         Dim QueryString As String = BuildQueryString(Method, Args)
         Dim Reader As StreamReader
-        Dim WebRequest As HttpWebRequest
+        Dim Request As HttpWebRequest
         Dim Response As HttpWebResponse = Nothing
         Try
             Dim Url As String = Me.Url
@@ -171,17 +171,17 @@ Public Class TelnoTorRestClient
                 Dim byteArray() As Byte = encoding.GetBytes(QueryString)
 
                 ' Build the Web request.
-                WebRequest = WebRequest.Create(Url)
+                Request = WebRequest.Create(Url)
 
                 ' Submit the form using the POST method
-                WebRequest.Method = "POST"
-                WebRequest.ContentType = "application/x-www-form-urlencoded"
+                Request.Method = "POST"
+                Request.ContentType = "application/x-www-form-urlencoded"
 
                 ' Indicate the content-length of the POST data
-                WebRequest.ContentLength = byteArray.Length
+                Request.ContentLength = byteArray.Length
 
                 ' Grab the request stream for the POST data
-                Dim dataStream As Stream = WebRequest.GetRequestStream
+                Dim dataStream As Stream = Request.GetRequestStream
 
                 ' Write the POST out to the server
                 dataStream.Write(byteArray, 0, byteArray.Length)
@@ -190,7 +190,7 @@ Public Class TelnoTorRestClient
                 dataStream.Close()
             Else
                 Url &= "?" & QueryString
-                WebRequest = WebRequest.Create(Url)
+                Request = WebRequest.Create(Url)
 
             End If
 
@@ -198,7 +198,7 @@ Public Class TelnoTorRestClient
             System.Net.ServicePointManager.Expect100Continue = False
             ' HTTP error statuses throw WebException here, which the Catch below absorbs after
             ' emptying LastResponse.
-            Response = WebRequest.GetResponse
+            Response = Request.GetResponse
             Reader = New StreamReader(Response.GetResponseStream)
 
             ' Read the response into the response string
