@@ -65,10 +65,10 @@ Public Class frmImportTimes
 
         ' Appending starts at the current last slot and overwrites it when it is empty, else
         ' after it. After Clear that slot is the single empty entry.
-        Dim O As Integer = 0
+        Dim Offset As Integer = 0
         If Not IsNothing(Lines) Then
-            O = Lines.Length - 1
-            If Lines(O) <> "" Then O += 1
+            Offset = Lines.Length - 1
+            If Lines(Offset) <> "" Then Offset += 1
             ReDim Preserve Lines(((Lines.Length + S.Length) - 1))
         Else
             ReDim Lines((S.Length - 1))
@@ -76,9 +76,9 @@ Public Class frmImportTimes
 
         For j As Integer = 0 To S.Length - 1
             Try
-                Lines(j + O) = S(j)
+                Lines(j + Offset) = S(j)
             Catch
-                Lines(j + O) = ""
+                Lines(j + Offset) = ""
             End Try
         Next
     End Sub
