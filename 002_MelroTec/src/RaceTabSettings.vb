@@ -87,11 +87,17 @@ Public Class RaceTabSettings
     End Property
 
     ''' <summary>
-    ''' Puts the file first in the setting "Recent Documents" (names split by "|", newest first,
-    ''' at most ten).
+    ''' The setting "Recent Documents": file names split by "|", newest first, at most ten.
+    ''' </summary>
+    Public Function RecentDocuments() As String()
+        Return GetSetting("Recent Documents", "").Split(New Char() {"|"c}, StringSplitOptions.RemoveEmptyEntries)
+    End Function
+
+    ''' <summary>
+    ''' Puts the file first in RecentDocuments.
     ''' </summary>
     Public Sub AddRecentDocument(ByVal FilePath As String)
-        Dim Recent As New List(Of String)(GetSetting("Recent Documents", "").Split(New Char() {"|"c}, StringSplitOptions.RemoveEmptyEntries))
+        Dim Recent As New List(Of String)(RecentDocuments())
         Recent.Remove(FilePath)
         Recent.Insert(0, FilePath)
         If Recent.Count > 10 Then Recent.RemoveRange(10, Recent.Count - 10)

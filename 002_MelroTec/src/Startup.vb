@@ -25,7 +25,7 @@ Public Class Startup
         If Page IsNot Nothing Then Page.Dispose()
         Page = Nothing
         lstRecent.Items.Clear()
-        lstRecent.Items.AddRange(Settings.GetSetting("Recent Documents", "").Split(New Char() {"|"c}, StringSplitOptions.RemoveEmptyEntries))
+        lstRecent.Items.AddRange(Settings.RecentDocuments())
         pnlStart.Visible = True
     End Sub
 
