@@ -71,4 +71,22 @@ Public Class Database
         Execute(Sql, Values)
         Return CInt(GetValue("SELECT last_insert_rowid()"))
     End Function
+
+    ''' <summary>
+    ''' Adds a row when Id is 0, else updates row Id; returns the row's id. Columns is a comma list of
+    ''' column names, one for each value.
+    ''' </summary>
+    Public Function Row_Save(ByVal Table As String, ByVal Id As Integer, ByVal Columns As String, ByVal ParamArray Values() As Object) As Integer
+        Dim Names() As String = Columns.Split(","c)
+        Dim Params(Names.Length - 1) As String
+        For i As Integer = 0 To Names.Length - 1
+            Params(i) = "@p" & i
+            Names(i) = Names(i).Trim & " = @p" & i
+        Next
+        If Id = 0 Then Return Insert("INSERT INTO " & Table & " (" & Columns & ") VALUES (" & String.Join(", ", Params) & ")", Values)
+        Dim WithId As New List(Of Object)(Values)
+        WithId.Add(Id)
+        Execute("UPDATE " & Table & " SET " & String.Join(", ", Names) & " WHERE id = @p" & Values.Length, WithId.ToArray)
+        Return Id
+    End Function
 End Class

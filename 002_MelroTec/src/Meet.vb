@@ -160,24 +160,6 @@ Public Class Meet
         Return dt.Rows(0)
     End Function
 
-    ''' <summary>
-    ''' Adds a row when Id is 0, else updates row Id; returns the row's id. Columns is a comma list of
-    ''' this class's own column names, one for each value.
-    ''' </summary>
-    Private Function Row_Save(ByVal Table As String, ByVal Id As Integer, ByVal Columns As String, ByVal ParamArray Values() As Object) As Integer
-        Dim Names() As String = Columns.Split(","c)
-        Dim Params(Names.Length - 1) As String
-        For i As Integer = 0 To Names.Length - 1
-            Params(i) = "@p" & i
-            Names(i) = Names(i).Trim & " = @p" & i
-        Next
-        If Id = 0 Then Return Database.Insert("INSERT INTO " & Table & " (" & Columns & ") VALUES (" & String.Join(", ", Params) & ")", Values)
-        Dim WithId As New List(Of Object)(Values)
-        WithId.Add(Id)
-        Database.Execute("UPDATE " & Table & " SET " & String.Join(", ", Names) & " WHERE id = @p" & Values.Length, WithId.ToArray)
-        Return Id
-    End Function
-
     Public Function Division_Get(ByVal Id As Integer) As Division
         Dim Div As New Division
         Dim r As DataRow = Row_Get("divisions", Id)
@@ -195,7 +177,7 @@ Public Class Meet
     End Function
 
     Public Sub Division_Save(ByVal Div As Division)
-        Div.Id = Row_Save("divisions", Div.Id, "name, male_name, female_name, mixed_name, age_min, age_max, is_metric", Div.Name, Div.MaleName, Div.FemaleName, Div.MixedName, Div.AgeMin, Div.AgeMax, Div.IsMetric)
+        Div.Id = Database.Row_Save("divisions", Div.Id, "name, male_name, female_name, mixed_name, age_min, age_max, is_metric", Div.Name, Div.MaleName, Div.FemaleName, Div.MixedName, Div.AgeMin, Div.AgeMax, Div.IsMetric)
     End Sub
 
     ''' <summary>
@@ -218,7 +200,7 @@ Public Class Meet
     End Function
 
     Public Sub Group_Save(ByVal g As Group)
-        g.Id = Row_Save("groups", g.Id, "name, age_min, age_max", g.Name, g.AgeMin, g.AgeMax)
+        g.Id = Database.Row_Save("groups", g.Id, "name, age_min, age_max", g.Name, g.AgeMin, g.AgeMax)
     End Sub
 
     Public Function Classification_Get(ByVal Id As Integer) As Classification
@@ -238,7 +220,7 @@ Public Class Meet
     End Function
 
     Public Sub Classification_Save(ByVal c As Classification)
-        c.Id = Row_Save("classifications", c.Id, "name, description, type, age_min, age_max, precedence, exclusive", c.Name, c.Description, c.Type, c.AgeMin, c.AgeMax, c.Precedence, c.Exclusive)
+        c.Id = Database.Row_Save("classifications", c.Id, "name, description, type, age_min, age_max, precedence, exclusive", c.Name, c.Description, c.Type, c.AgeMin, c.AgeMax, c.Precedence, c.Exclusive)
     End Sub
 #End Region
 
@@ -246,7 +228,7 @@ Public Class Meet
     Public Function Event_Add(ByVal Name As String) As MeetEvent
         Dim ev As New MeetEvent
         ev.Name = Name
-        ev.Id = Row_Save("events", 0, "name, division_id, type, is_metric", Name, 0, "", False)
+        ev.Id = Database.Row_Save("events", 0, "name, division_id, type, is_metric", Name, 0, "", False)
         Return ev
     End Function
 
@@ -279,7 +261,7 @@ Public Class Meet
             Dim Id As Object = Database.GetValue("SELECT id FROM entries WHERE event_id = @p0 AND round = @p1 AND heat = @p2 AND athlete_id = @p3", E.EventId, E.Round, E.Heat, E.AthleteID)
             If Id IsNot Nothing Then E.Id = CInt(Id)
         End If
-        E.Id = Row_Save("entries", E.Id, "event_id, round, heat, athlete_id, place, finish_time", E.EventId, E.Round, E.Heat, E.AthleteID, E.Place, IIf(E.FinishTime = 0, DBNull.Value, E.FinishTime))
+        E.Id = Database.Row_Save("entries", E.Id, "event_id, round, heat, athlete_id, place, finish_time", E.EventId, E.Round, E.Heat, E.AthleteID, E.Place, IIf(E.FinishTime = 0, DBNull.Value, E.FinishTime))
     End Sub
 
     Public Sub Heat_Clear(ByVal EventId As Integer, ByVal Round As Integer, ByVal Heat As Integer, ByVal Choice As frmClearHeat.ClearOption)
@@ -338,11 +320,11 @@ Public Class Meet
             End If
         Next
         If Columns.Count = 0 Then Return Database.Insert("INSERT INTO athletes DEFAULT VALUES")
-        Return Row_Save("athletes", 0, String.Join(", ", Columns), Kept.ToArray)
+        Return Database.Row_Save("athletes", 0, String.Join(", ", Columns), Kept.ToArray)
     End Function
 
     Public Sub Chip_Add(ByVal AthleteId As Integer, ByVal Chip As String)
-        Row_Save("chips", 0, "athlete_id, chip", AthleteId, Chip)
+        Database.Row_Save("chips", 0, "athlete_id, chip", AthleteId, Chip)
     End Sub
 
     ''' <summary>
@@ -360,7 +342,7 @@ Public Class Meet
     Public Function Team_GetIDByName(ByVal Name As String) As Integer
         If Name.Trim.Length = 0 Then Return 0
         Dim Id As Object = Database.GetValue("SELECT id FROM teams WHERE name = @p0", Name.Trim)
-        If Id Is Nothing Then Return Row_Save("teams", 0, "name", Name.Trim)
+        If Id Is Nothing Then Return Database.Row_Save("teams", 0, "name", Name.Trim)
         Return CInt(Id)
     End Function
 

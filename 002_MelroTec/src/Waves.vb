@@ -16,10 +16,6 @@ Public Class Waves
     ''' Id 0 adds a new wave. Returns the wave's id.
     ''' </summary>
     Public Function Save(ByVal Id As Integer, ByVal Name As String, ByVal OffsetMilliseconds As Integer) As Integer
-        If Id > 0 Then
-            Db.Execute("UPDATE waves SET name = @p0, offset_ms = @p1 WHERE id = @p2", Name, OffsetMilliseconds, Id)
-            Return Id
-        End If
-        Return Db.Insert("INSERT INTO waves (name, offset_ms) VALUES (@p0, @p1)", Name, OffsetMilliseconds)
+        Return Db.Row_Save("waves", Id, "name, offset_ms", Name, OffsetMilliseconds)
     End Function
 End Class
