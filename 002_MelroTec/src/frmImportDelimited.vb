@@ -39,7 +39,8 @@ Public Class frmImportDelimited
             Dim Values As New Dictionary(Of String, Object)
             ' Blank cells stay out, so their columns are left empty; quotes around a value go.
             For c As Integer = 0 To Math.Min(Names.Length, Cells.Length) - 1
-                If Cells(c).Trim.Trim(""""c).Length > 0 Then Values(Names(c).Trim.Trim(""""c)) = Cells(c).Trim.Trim(""""c)
+                Dim Cell As String = Cells(c).Trim.Trim(""""c)
+                If Cell.Length > 0 Then Values(Names(c).Trim.Trim(""""c)) = Cell
             Next
             If Values.Count = 0 Then Continue For
             If Values.ContainsKey("team_name") Then Values("team_id") = Meet.Team_GetIDByName(Values("team_name"))
